@@ -348,8 +348,6 @@ Partial Public Class PrintOptions
         RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(info))
     End Sub
 
-    Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
-
 End Class
 
 ' dozvoljava samo tipove potrebne za učitavanje fonta
