@@ -28,9 +28,9 @@ Public Class AssemblyPathInfo
      Assembly.GetExecutingAssembly().GetName().CodeBase)
 
     slash = ss.IndexOf(New [String](":".ToCharArray()))
-    ' Skipping that colon and the backslash after it leaves C:\App. With no colon, IndexOf gives
-    ' -1 and only the first character is dropped.
-    m_PutDoDir = ss.Substring(slash + 2)
+    ' Skipping that colon and a backslash after it leaves C:\App on Windows and /usr/lib/app on
+    ' Linux. With no colon, IndexOf gives -1 and only leading backslashes are dropped.
+    m_PutDoDir = ss.Substring(slash + 1).TrimStart("\"c)
   End Sub
 
   Public Enum IspisR1 As Byte

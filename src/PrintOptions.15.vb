@@ -200,7 +200,8 @@ Partial Public Class PrintOptions
                ' here falls through to ToString.
                SELECT CASE property__1.PropertyType.ToString()
                   Case "System.String"
-                     att_s.Value = property__1.GetValue(Me, Nothing).ToString()
+                     ' A string still Nothing is written as an empty attribute.
+                     att_s.Value = CStr(property__1.GetValue(Me, Nothing))
                   Case "System.Boolean"
                      att_s.Value = property__1.GetValue(Me, Nothing).ToString()
                   Case "System.Byte"

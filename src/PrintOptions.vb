@@ -885,4 +885,11 @@ Partial Public Class PrintOptions
     ''' value.
     ''' </summary>
     Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+    ''' <summary>
+    ''' The default settings location is the program folder.
+    ''' </summary>
+    Public Sub New()
+        mAppPath = New AssemblyPathInfo().DirectoryPath
+    End Sub
 End Class
