@@ -75,9 +75,9 @@ Partial Public Class PrintOptions
                             & "OtpremnicaFooterTemeljniKapital=""" & _OtpremnicaFooterTemeljniKapital.ToString & """ " _
                             & "OtpremnicaFooterOdgovornaOsoba=""" & _OtpremnicaFooterOdgovornaOsoba.ToString & """ " _
                             & "OtpremnicaHeaderOIB=""" & _OtpremnicaHeaderOIB.ToString & """ " _
-                            & "OtpremnicaFooterAlign=""" & _OtpremnicaFooterAlign.ToString & """ " _
+                            & "OtpremnicaFooterAlajn=""" & _OtpremnicaFooterAlign.ToString & """ " _
                             & "OtpremnicaFooterDodatniTekst=""" & FormatXml(_OtpremnicaFooterDodatniTekst) & """ " _
-                            & "OtpremnicaFooterDodatniTekstAlign=""" & _OtpremnicaFooterDodatniTekstAlign.ToString & """ " _
+                            & "OtpremnicaFooterDodatniTekstAlajn=""" & _OtpremnicaFooterDodatniTekstAlign.ToString & """ " _
                             & "OtpremnicaKolicinaDecimala=""" & _OtpremnicaKolicinaDecimala.ToString & """ " _
                             & "OtpremnicaCijenaDecimala=""" & _OtpremnicaCijenaDecimala.ToString & """ " _
                             & "OtpremnicaFontDodatnoBoja=""" & _OtpremnicaFontDodatnoBoja.A.ToString & ";" & _OtpremnicaFontDodatnoBoja.R.ToString & ";" & _OtpremnicaFontDodatnoBoja.G.ToString & ";" & _OtpremnicaFontDodatnoBoja.B.ToString & """ " _

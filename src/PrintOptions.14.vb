@@ -58,9 +58,9 @@ Partial Public Class PrintOptions
                     "NarudzbenicaFooterTemeljniKapital=""" & Me._NarudzbenicaFooterTemeljniKapital.ToString & """ " & _
                     "NarudzbenicaFooterOdgovornaOsoba=""" & Me._NarudzbenicaFooterOdgovornaOsoba.ToString & """ " & _
                     "NarudzbenicaHeaderOIB=""" & Me._NarudzbenicaHeaderOIB.ToString & """ " & _
-                    "NarudzbenicaFooterAlign=""" & Me._NarudzbenicaFooterAlign.ToString & """ " & _
+                    "NarudzbenicaFooterAlajn=""" & Me._NarudzbenicaFooterAlign.ToString & """ " & _
                     "NarudzbenicaFooterDodatniTekst=""" & FormatXml(_NarudzbenicaFooterDodatniTekst) & """ " & _
-                    "NarudzbenicaFooterDodatniTekstAlign=""" & Me._NarudzbenicaFooterDodatniTekstAlign.ToString & """ " & _
+                    "NarudzbenicaFooterDodatniTekstAlajn=""" & Me._NarudzbenicaFooterDodatniTekstAlign.ToString & """ " & _
                     "NarudzbenicaKolicinaDecimala=""" & Me._NarudzbenicaKolicinaDecimala.ToString & """ " & _
                     "NarudzbenicaFontDodatnoBoja=""" & Me._NarudzbenicaFontDodatnoBoja.A.ToString & ";" & Me._NarudzbenicaFontDodatnoBoja.R.ToString & ";" & Me._NarudzbenicaFontDodatnoBoja.G.ToString & ";" & Me._NarudzbenicaFontDodatnoBoja.B.ToString & """ " & _
                     "NarudzbenicaFontDodatno=""" & DajFontString(17) & """ " & _
@@ -128,8 +128,8 @@ Partial Public Class PrintOptions
                     "NarudzbenicaArtikliIznos=""" & Me._NarudzbenicaArtikliIznos.ToString & """ " & _
                     "NarudzbenicaPotpisDirektora=""" & Me._NarudzbenicaPotpisDirektora.ToString & """ " & _
                     "NarudzbenicaFooterImeTvrtke=""" & Me._NarudzbenicaFooterImeTvrtke.ToString & """ " & _
-                    "AdresaNarudzbenicaFooter=""" & Me._NarudzbenicaFooterAdresa.ToString & """ " & _
-                    "SjedisteNarudzbenicaFooter=""" & Me._NarudzbenicaFooterSjediste.ToString & """ " & _
+                    "NarudzbenicaFooterAdresa=""" & Me._NarudzbenicaFooterAdresa.ToString & """ " & _
+                    "NarudzbenicaFooterSjediste=""" & Me._NarudzbenicaFooterSjediste.ToString & """ " & _
                     "NarudzbenicaFooterTelefon=""" & Me._NarudzbenicaFooterTelefon.ToString & """ " & _
                     "NarudzbenicaFooterMobitel=""" & Me._NarudzbenicaFooterMobitel.ToString & """ " & _
                     "NarudzbenicaFooterEmail=""" & Me._NarudzbenicaFooterEmail.ToString & """ " & _

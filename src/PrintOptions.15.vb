@@ -26,7 +26,7 @@ Partial Public Class PrintOptions
             sb.AppendLine( _
                "<Opcije " & _
              "PonudaLOGO=""" & _PonudaLOGO.ToString() & """" & _
-             " PonudaFooterDodatniRazmak=""" & _PonudaFooterDodatniRazmak.ToString() & """" & _
+             " PonudaFooterDodatniRazmak=""" & Decimal.ToOACurrency(_PonudaFooterDodatniRazmak).ToString() & """" & _
              " PonudeCijeneMaloprodaja=""" & _PonudeCijeneMaloprodaja.ToString() & """" & _
              " PonudaOIBPartnerLijevo=""" & _PonudaOIBPartnerLijevo.ToString() & """" & _
              " PonudaArtikliSlika=""" & _PonudaArtikliSlika.ToString() & """" & _
@@ -59,9 +59,9 @@ Partial Public Class PrintOptions
              " PonudaFooterTemeljniKapital=""" & _PonudaFooterTemeljniKapital.ToString() & """" & _
              " PonudaFooterOdgovornaOsoba=""" & _PonudaFooterOdgovornaOsoba.ToString() & """" & _
              " PonudaHeaderOIB=""" & _PonudaHeaderOIB.ToString() & """" & _
-             " PonudaFooterAlign=""" & _PonudaFooterAlign.ToString() & """" & _
+             " PonudaFooterAlajn=""" & _PonudaFooterAlign.ToString() & """" & _
              " PonudaFooterDodatniTekst=""" & FormatXml(_PonudaFooterDodatniTekst) & """" & _
-             " PonudaFooterDodatniTekstAlign=""" & _PonudaFooterDodatniTekstAlign.ToString() & """" & _
+             " PonudaFooterDodatniTekstAlajn=""" & _PonudaFooterDodatniTekstAlign.ToString() & """" & _
              " PonudaKolicinaDecimala=""" & _PonudaKolicinaDecimala.ToString() & """" & _
              " PonudaCijenaDecimala=""" & _PonudaCijenaDecimala.ToString() & """" & _
              " PonudaFontDodatnoBoja=""" & _PonudaFontDodatnoBoja.A.ToString() & ";" & _PonudaFontDodatnoBoja.R.ToString() & ";" & _PonudaFontDodatnoBoja.G.ToString() & ";" & _PonudaFontDodatnoBoja.B.ToString() & """" & _
@@ -131,11 +131,11 @@ Partial Public Class PrintOptions
              " PonudaArtikliPoreznaStopa=""" & _PonudaArtikliPoreznaStopa.ToString() & """" & _
              " PonudaArtikliCijenaRabat=""" & _PonudaArtikliCijenaRabat.ToString() & """" & _
              " PonudaPotpisDirektora=""" & _PonudaPotpisDirektora.ToString() & """" & _
-             " PotpisDirektor=""" & FormatXml(_PotpisDirektor.ToString()) & """" & _
+             " PotpisDirektor=""" & FormatXml(_PotpisDirektor) & """" & _
              " RedniBrojeviArtikliPonuda=""" & _RedniBrojeviArtikliPonuda.ToString() & """" & _
              " PonudaFooterImeTvrtke=""" & _PonudaFooterImeTvrtke.ToString() & """" & _
-             " AdresaPonudaFooter=""" & _PonudaFooterAdresa.ToString() & """" & _
-             " SjedistePonudaFooter=""" & _PonudaFooterSjediste.ToString() & """" & _
+             " PonudaFooterAdresa=""" & _PonudaFooterAdresa.ToString() & """" & _
+             " PonudaFooterSjediste=""" & _PonudaFooterSjediste.ToString() & """" & _
              " PonudaFooterTelefon=""" & _PonudaFooterTelefon.ToString & """" & _
              " PonudaFooterMobitel=""" & _PonudaFooterMobitel.ToString & """" & _
              " PonudaFooterEmail=""" & _PonudaFooterEmail.ToString() & """" & _

@@ -1310,6 +1310,19 @@ Partial Public Class PrintOptions
 
         End Set
     End Property
+    Public Property NarudzbenicaUkupnoBold() As Boolean
+        Get
+            If Me._NarudzbenicaUkupnoBold = 1 Then Return True
+            Return False
+        End Get
+        Set(ByVal value As Boolean)
+            If value = True Then
+                Me._NarudzbenicaUkupnoBold = 1
+            Else
+                Me._NarudzbenicaUkupnoBold = 0
+            End If
+        End Set
+    End Property
     Public Property NarudzbenicaArtikliKataloski() As Boolean
         Get
             If Me._NarudzbenicaArtikliKataloski = 1 Then Return True

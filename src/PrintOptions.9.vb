@@ -53,9 +53,9 @@ Partial Public Class PrintOptions
                            "FakturaFooterTemeljniKapital=""" & _FakturaFooterTemeljniKapital.ToString & """ " &
                            "FakturaFooterOdgovornaOsoba=""" & _FakturaFooterOdgovornaOsoba.ToString & """ " &
                            "FakturaHeaderOIB=""" & _FakturaHeaderOIB.ToString & """ " &
-                           "FakturaFooterAlign=""" & _FakturaFooterAlign.ToString & """ " &
+                           "FakturaFooterAlajn=""" & _FakturaFooterAlign.ToString & """ " &
                            "FakturaFooterDodatniTekst=""" & FormatXml(_FakturaFooterDodatniTekst) & """ " &
-                           "FakturaFooterDodatniTekstAlign=""" & _FakturaFooterDodatniTekstAlign.ToString & """ " &
+                           "FakturaFooterDodatniTekstAlajn=""" & _FakturaFooterDodatniTekstAlign.ToString & """ " &
                            "FakturaKolicinaDecimala=""" & _FakturaKolicinaDecimala.ToString & """ " &
                            "FakturaCijenaDecimala=""" & _FakturaCijenaDecimala.ToString & """ " &
                            "FakturaFontDodatnoBoja=""" & _FakturaFontDodatnoBoja.A.ToString & ";" & _FakturaFontDodatnoBoja.R.ToString & ";" & _FakturaFontDodatnoBoja.G.ToString & ";" & _FakturaFontDodatnoBoja.B.ToString & """ " &
@@ -138,11 +138,11 @@ Partial Public Class PrintOptions
                            "FakturaArtikliCijenaRabat=""" & _FakturaArtikliCijenaRabat.ToString & """ " &
                            "FakturaPotpisDirektora=""" & _FakturaPotpisDirektora.ToString & """ " &
                            "FakturaRobuPreuzeo=""" & _FakturaRobuPreuzeo.ToString & """ " &
-                           "PotpisDirektor=""" & FormatXml(_PotpisDirektor.ToString) & """ " &
+                           "PotpisDirektor=""" & FormatXml(_PotpisDirektor) & """ " &
                            "RedniBrojeviArtikliFaktura=""" & _RedniBrojeviArtikliFaktura.ToString & """ " &
                            "FakturaFooterImeTvrtke=""" & _FakturaFooterImeTvrtke.ToString & """ " &
-                           "AdresaFakturaFooter=""" & _FakturaFooterAdresa.ToString & """ " &
-                           "SjedisteFakturaFooter=""" & _FakturaFooterSjediste.ToString & """ " &
+                           "FakturaFooterAdresa=""" & _FakturaFooterAdresa.ToString & """ " &
+                           "FakturaFooterSjediste=""" & _FakturaFooterSjediste.ToString & """ " &
                            "FakturaFooterTelefon=""" & _FakturaFooterTelefon.ToString & """ " &
                            "FakturaFooterMobitel=""" & _FakturaFooterMobitel.ToString & """ " &
                            "FakturaFooterEmail=""" & _FakturaFooterEmail.ToString & """ " &
