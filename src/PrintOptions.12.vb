@@ -325,7 +325,7 @@ Partial Public Class PrintOptions
         _IspisNarudzbenicaBojaRubovi = _IspisPonudaBojaRubovi
         _IspisNarudzbenicaBojaArtikli = _IspisPonudaBojaArtikli
         _IspisNarudzbenicaBojaDole = _IspisPonudaBojaDole
-        _NarudzbenicaBojaGore = _IspisPonudaBojaGore
+        _IspisNarudzbenicaBojaGore = _IspisPonudaBojaGore
         _IspisNarudzbenicaBojaVrh = _IspisPonudaBojaVrh
         _NarudzbenicaBojaHeader = _PonudaBojaHeader
         _NarudzbenicaBojaFooter = _PonudaBojaFooter
@@ -348,7 +348,7 @@ Partial Public Class PrintOptions
         _NarudzbenicaFooterFax = _PonudaFooterFax
         _NarudzbenicaFontNaslov = _PonudaFontNaslov
         _NarudzbenicaFontV = _PonudaFontV
-        _NarudzbenicaFontV = _PonudaFontV
+        _NarudzbenicaFontVNaziv = _PonudaFontVNaziv
         _NarudzbenicaFontM = _PonudaFontM
         _NarudzbenicaFontF = _PonudaFontF
         _NarudzbenicaFontDodatno = _PonudaFontDodatno
