@@ -157,7 +157,7 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As String)
             Me._SlanjeMail_Port = value
-            Me.NotifyPropertyChanged("SlanjeMail_Host")
+            Me.NotifyPropertyChanged("SlanjeMail_Port")
         End Set
     End Property
     Public Property SlanjeMail_Adresa() As String
@@ -181,7 +181,7 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As String)
             Me._SlanjeMail_Lozinka = value
-            Me.NotifyPropertyChanged("SlanjeMail_Adresa")
+            Me.NotifyPropertyChanged("SlanjeMail_Lozinka")
         End Set
     End Property
     ''' <summary>
@@ -729,7 +729,7 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As String)
             _NarudzbeniceTekstIznadDatumaTekst = value
-            Me.NotifyPropertyChanged("NarudzbeniceIzradioTekst")
+            Me.NotifyPropertyChanged("NarudzbeniceTekstIznadDatumaTekst")
         End Set
     End Property
     Public Property FaktureTekstIznadDatuma() As Boolean
@@ -757,7 +757,7 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As String)
             _FaktureTekstIznadDatumaTekst = value
-            Me.NotifyPropertyChanged("FaktureIzradioTekst")
+            Me.NotifyPropertyChanged("FaktureTekstIznadDatumaTekst")
         End Set
     End Property
     Public Property PonudeTekstIznadDatuma() As Boolean
@@ -813,7 +813,7 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As String)
             _OtpremniceTekstIznadDatumaTekst = value
-            Me.NotifyPropertyChanged("OtpremniceIzradioTekst")
+            Me.NotifyPropertyChanged("OtpremniceTekstIznadDatumaTekst")
         End Set
     End Property
     ''' <summary>
@@ -1008,7 +1008,7 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As String)
             _FakturePoslovnaJedinicaTekst = value
-            Me.NotifyPropertyChanged("FaktureIzradioTekst")
+            Me.NotifyPropertyChanged("FakturePoslovnaJedinicaTekst")
         End Set
 
     End Property

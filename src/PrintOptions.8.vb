@@ -809,7 +809,7 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As Boolean)
             _FiskalizacijaPocetakNumeracijaOdJedan = value
-            NotifyPropertyChanged("PocetakNumeracijaOdJedan")
+            NotifyPropertyChanged("FiskalizacijaPocetakNumeracijaOdJedan")
         End Set
     End Property
     Public Property FiskalizacijaNumeracijaMaloprodaja() As Boolean
