@@ -384,11 +384,13 @@ Public MustInherit Class PropertyEditorBase
         ByVal context As ITypeDescriptorContext) As UITypeEditorEditStyle
 
         Try
-            ' GetEditControl is also called here just to check its type, so it runs on every style
-            ' query as well as on each edit.
-            Dim ctrl As Control = _
-                GetEditControl(context.PropertyDescriptor.Name, _
+            ' A control already built is only tested for its type: a grid that asks for the style
+            ' while the drop-down is open must not have the text being edited refilled.
+            Dim ctrl As Control = m_EditControl
+            If ctrl Is Nothing Then
+                ctrl = GetEditControl(context.PropertyDescriptor.Name, _
                                context.PropertyDescriptor.GetValue(context.Instance))
+            End If
             If TypeOf (ctrl) Is Form Then
                 ' Control is a form, so return Modal
                 Return UITypeEditorEditStyle.Modal
