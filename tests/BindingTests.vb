@@ -3,8 +3,10 @@ Imports System.Reflection
 
 ''' <summary>
 ''' PropertyChanged from the setters, job J9. Mono's data binding does not listen to the event,
-''' so the tests listen to it themselves.
+''' so the tests listen to it themselves. Setting OdrzavanjeCount saves the default config.xml,
+''' so these tests share the collection of the other tests that use it.
 ''' </summary>
+<Collection("DefaultLocation")>
 Public Class BindingTests
 
     Private Shared Function RaisedNames(p As PrintOptions, setter As Action) As List(Of String)

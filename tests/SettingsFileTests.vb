@@ -45,8 +45,14 @@ Public Class SettingsFileTests
         saved.FakturaTekstPrijeArtikala = "zadano"
         saved.SpremiSettings(Nothing)
         Assert.Equal("zadano", ReadOpcije(DefaultFile(), "FakturaTekstPrijeArtikala"))
-        ' Strings still Nothing are written empty.
+        ' Strings still Nothing are written empty, and every writable property without
+        ' attributes has its attribute.
         Assert.Equal("", ReadOpcije(DefaultFile(), "PonudaTekstPrijeArtikala"))
+        Dim xml As New Xml.XmlDocument()
+        xml.Load(DefaultFile())
+        Dim opcije As Xml.XmlNode = xml.SelectSingleNode("//Opcije")
+        Assert.Empty(GetType(PrintOptions).GetProperties().Where(
+            Function(pr) pr.CanWrite AndAlso pr.GetCustomAttributes(False).Length = 0 AndAlso opcije.Attributes(pr.Name) Is Nothing))
 
         Dim loaded As New PrintOptions()
         loaded.UcitajSetings(Nothing)
