@@ -48,11 +48,9 @@ Public Class SettingsFileTests
         ' Strings still Nothing are written empty, and every writable property without
         ' attributes has its attribute.
         Assert.Equal("", ReadOpcije(DefaultFile(), "PonudaTekstPrijeArtikala"))
-        Dim xml As New Xml.XmlDocument()
-        xml.Load(DefaultFile())
-        Dim opcije As Xml.XmlNode = xml.SelectSingleNode("//Opcije")
+        Dim written As Xml.XmlAttributeCollection = Opcije(DefaultFile()).Attributes
         Assert.Empty(GetType(PrintOptions).GetProperties().Where(
-            Function(pr) pr.CanWrite AndAlso pr.GetCustomAttributes(False).Length = 0 AndAlso opcije.Attributes(pr.Name) Is Nothing))
+            Function(pr) pr.CanWrite AndAlso pr.GetCustomAttributes(False).Length = 0 AndAlso written(pr.Name) Is Nothing))
 
         Dim loaded As New PrintOptions()
         loaded.UcitajSetings(Nothing)

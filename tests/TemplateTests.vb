@@ -8,9 +8,7 @@ Imports System.Reflection
 Public Class TemplateTests
 
     Private Shared Function AttributeNames(fileName As String) As List(Of String)
-        Dim xml As New Xml.XmlDocument()
-        xml.Load(fileName)
-        Return xml.SelectSingleNode("//Opcije").Attributes.Cast(Of Xml.XmlAttribute)().Select(Function(a) a.Name).ToList()
+        Return Opcije(fileName).Attributes.Cast(Of Xml.XmlAttribute)().Select(Function(a) a.Name).ToList()
     End Function
 
     ''' <summary>
@@ -41,8 +39,9 @@ Public Class TemplateTests
         Dim source As New PrintOptions()
         Dim save = Sub(fileName As String) CallByName(source, "SpremiPredlozak" & document, CallType.Method, fileName)
 
-        save(Path.Combine(folder, "names.xml"))
-        Dim names As List(Of String) = AttributeNames(Path.Combine(folder, "names.xml"))
+        Dim namesFile As String = Path.Combine(folder, "names.xml")
+        save(namesFile)
+        Dim names As List(Of String) = AttributeNames(namesFile)
         Assert.Empty(names.Where(Function(n) GetType(PrintOptions).GetProperty(n) Is Nothing))
         For Each name As String In names
             Dim prop As PropertyInfo = GetType(PrintOptions).GetProperty(name)

@@ -21,12 +21,19 @@ Friend Module TestFiles
     End Function
 
     ''' <summary>
+    ''' The Opcije element of a settings file.
+    ''' </summary>
+    Function Opcije(fileName As String) As Xml.XmlNode
+        Dim xml As New Xml.XmlDocument()
+        xml.Load(fileName)
+        Return xml.SelectSingleNode("//Opcije")
+    End Function
+
+    ''' <summary>
     ''' The attribute of the Opcije element of a settings file, Nothing when it is not there.
     ''' </summary>
     Function ReadOpcije(fileName As String, name As String) As String
-        Dim xml As New Xml.XmlDocument()
-        xml.Load(fileName)
-        Dim attribute As Xml.XmlAttribute = xml.SelectSingleNode("//Opcije").Attributes(name)
+        Dim attribute As Xml.XmlAttribute = Opcije(fileName).Attributes(name)
         Return If(attribute Is Nothing, Nothing, attribute.Value)
     End Function
 
