@@ -6,8 +6,8 @@ Partial Public Class PrintOptions
     ''' <summary>
     ''' Writes every delivery-note print setting as attributes of a single Opcije element under root
     ''' and saves it to file_name, replacing any file already at that path. Any failure, whether
-    ''' while building, parsing or writing, is shown in a message box and is not passed on to the
-    ''' caller.
+    ''' while building, parsing or writing, is shown in a message box, and the function then
+    ''' returns 1 instead of 0.
     ''' </summary>
     Public Function SpremiPredlozakOtpremnica(file_name As String) As Byte
         Try
@@ -185,9 +185,10 @@ Partial Public Class PrintOptions
             Me._xmlDocument = Nothing
 
         Catch ex As Exception
-            ' Only the exception message is shown. The exception is not rethrown, so the caller
-            ' has no other signal that the save failed.
+            ' Only the exception message is shown. The exception is not rethrown; the caller gets
+            ' 1 instead of 0.
             MsgBox(ex.Message)
+            Return 1
         End Try
     End Function
 

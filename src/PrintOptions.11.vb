@@ -379,6 +379,7 @@ Partial Public Class PrintOptions
         _FakturaZaglavljeTekst = _PonudaZaglavljeTekst
         _FakturaAutoLogoSize = _PonudaAutoLogoSize
         _FakturaIspisNazivTvrtka = _PonudaIspisNazivTvrtka
+        _FakturaOIBPartnerLijevo = _PonudaOIBPartnerLijevo
         _FakturaIspisAdresaTvrtka = _PonudaIspisAdresaTvrtka
         _FakturaIspisSjedisteTvrtka = _PonudaIspisSjedisteTvrtka
         _FakturaIspisSjedisteDrzava = _PonudaIspisSjedisteDrzava

@@ -161,6 +161,7 @@ Partial Public Class PrintOptions : Implements INotifyPropertyChanged
         _OtpremnicaMargineDesno = _FakturaMargineDesno
         _OtpremnicaMargineLijevo = _FakturaMargineLijevo
         _OtpremniceIzradio = _FaktureIzradio
+        _OtpremnicaIspisMobitel = _FakturaIspisMobitel
         _OtpremnicaIspisFax = _FakturaIspisFax
         _OtpremnicaIspisMail = _FakturaIspisMail
         _OtpremnicaIspisTelefon = _FakturaIspisTelefon
@@ -195,6 +196,7 @@ Partial Public Class PrintOptions : Implements INotifyPropertyChanged
         _OtpremnicaZaglavljeTekst = _FakturaZaglavljeTekst
         _OtpremnicaAutoLogoSize = _FakturaAutoLogoSize
         _OtpremnicaIspisNazivTvrtka = _FakturaIspisNazivTvrtka
+        _OtpremnicaOIBPartnerLijevo = _FakturaOIBPartnerLijevo
         _OtpremnicaIspisAdresaTvrtka = _FakturaIspisAdresaTvrtka
         _OtpremnicaIspisSjedisteTvrtka = _FakturaIspisSjedisteTvrtka
         _OtpremnicaIspisSjedisteDrzava = _FakturaIspisSjedisteDrzava
@@ -233,6 +235,9 @@ Partial Public Class PrintOptions : Implements INotifyPropertyChanged
         _OtpremnicaArtikliMjera = _FakturaArtikliMjera
         _OtpremnicaArtikliRabatKN = _FakturaArtikliRabatKN
         _OtpremnicaArtikliRabatPosto = _FakturaArtikliRabatPosto
+        _OtpremnicaArtikliPopust = _FakturaArtikliPopust
+        _OtpremnicaArtikliPopustPosto = _FakturaArtikliPopustPosto
+        _OtpremnicaArtikliPoreznaStopa = _FakturaArtikliPoreznaStopa
         _OtpremnicaArtikliCijenaRabat = _FakturaArtikliCijenaRabat
         _OtpremnicaPotpisDirektora = _FakturaPotpisDirektora
         ' The prefix sits at the end of the name here too.
@@ -314,6 +319,9 @@ Partial Public Class PrintOptions : Implements INotifyPropertyChanged
         _OtpremnicaHeaderLinijaIspodWidth = _PonudaHeaderLinijaIspodWidth
         _OtpremnicaHeaderLinijaIspodBoja = _PonudaHeaderLinijaIspodBoja
         _OtpremnicaHeaderLinijaIspod = _PonudaHeaderLinijaIspod
+        _OtpremnicaFooterLinijaIznadWidth = _PonudaFooterLinijaIznadWidth
+        _OtpremnicaFooterLinijaIznadBoja = _PonudaFooterLinijaIznadBoja
+        _OtpremnicaFooterLinijaIznad = _PonudaFooterLinijaIznad
         ' The source uses the _SjedisteDatum + type form, not a type prefix, to match
         ' _SjedisteDatumOtpremnica.
         _SjedisteDatumOtpremnica = _SjedisteDatumPonuda

@@ -7,7 +7,7 @@ Partial Public Class PrintOptions
 
   ''' <summary>
   ''' Writes every purchase-order print setting as attributes of a single Opcije element under root,
-  ''' and replaces any file already at file_name. No Return statement assigns the Byte result.
+  ''' and replaces any file already at file_name. The result is 0, or 1 when the save fails.
   ''' </summary>
   Public Overloads Function SpremiPredlozakNarudzbenica(ByVal file_name As String) As Byte
     Try
@@ -158,8 +158,9 @@ Partial Public Class PrintOptions
 
     Catch ex As Exception
       ' Every error, whether overflow, malformed XML or a failed file write, is reported only as
-      ' its message text. It is not rethrown, so the caller gets no exception.
+      ' its message text. It is not rethrown, so the caller gets no exception, only the result 1.
       MsgBox(ex.Message)
+      Return 1
     End Try
   End Function
 

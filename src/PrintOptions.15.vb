@@ -9,8 +9,8 @@ Partial Public Class PrintOptions
 
    ''' <summary>
    ''' Writes the quote print settings as attributes of a single Opcije element under root. Any
-   ''' failure, including a bad path or a decimal out of the currency range, is only shown in a
-   ''' message box and is not passed to the caller.
+   ''' failure, including a bad path or a decimal out of the currency range, is shown in a
+   ''' message box, and the function then returns 1 instead of 0.
    ''' </summary>
    Public Function SpremiPredlozakPonuda(ByVal file_name As String) As Byte
         Try
@@ -164,9 +164,9 @@ Partial Public Class PrintOptions
             _xmlDocument = Nothing
 
         Catch ex As Exception
-            ' The message box is the only sign of failure, and the caller carries on as if the
-            ' save worked.
+            ' The message box shows the failure, and the caller gets 1 instead of 0.
             MsgBox(ex.Message)
+            Return 1
         End Try
     End Function
 

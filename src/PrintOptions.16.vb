@@ -118,13 +118,13 @@ Partial Public Class PrintOptions
                     Me._OtpremnicaFontVNaziv = bf.Deserialize(ms)
                 Case 25
                     Me._NarudzbenicaFontVNaziv = bf.Deserialize(ms)
-                Case 21
+                Case 18
                     Me._NarudzbenicaFontNaslov = bf.Deserialize(ms)
                 Case 20
                     Me._NarudzbenicaFontM = bf.Deserialize(ms)
                 Case 19
                     Me._NarudzbenicaFontV = bf.Deserialize(ms)
-                Case 18
+                Case 21
                     Me._NarudzbenicaFontF = bf.Deserialize(ms)
                 Case 17
                     Me._NarudzbenicaFontDodatno = bf.Deserialize(ms)
@@ -165,13 +165,13 @@ Partial Public Class PrintOptions
             End Select
         Catch ex As Exception
             Select Case koji
-                Case 21
+                Case 18
                     Me._NarudzbenicaFontNaslov = New Font("Tahoma", 9, FontStyle.Regular)
                 Case 20
                     Me._NarudzbenicaFontM = New Font("Tahoma", 9, FontStyle.Regular)
                 Case 19
                     Me._NarudzbenicaFontV = New Font("Tahoma", 11, FontStyle.Regular)
-                Case 18
+                Case 21
                     Me._NarudzbenicaFontF = New Font("Tahoma", 8, FontStyle.Regular)
                 Case 17
                     Me._NarudzbenicaFontDodatno = New Font("Tahoma", 8, FontStyle.Regular)

@@ -175,8 +175,9 @@ Partial Public Class PrintOptions
 
         Catch ex As Exception
             ' Every failure ends here, whether overflow, bad markup or a file error. The user sees
-            ' only the message text. The exception is not rethrown, so a caller cannot catch it.
+            ' only the message text. The exception is not rethrown; the caller gets 1 instead of 0.
             MsgBox(ex.Message)
+            Return 1
         End Try
 
     End Function

@@ -65,6 +65,23 @@ Public Class TemplateTests
     End Sub
 
     <Fact>
+    Public Sub TheIndexedFontLoaderTakesThePurchaseOrderTitleAndFooterFonts()
+        Dim source As New PrintOptions()
+        source.NarudzbenicaFontNaslov = New Font(FontFamily.GenericSansSerif, 16.0F, FontStyle.Bold)
+        source.NarudzbenicaFontF = New Font(FontFamily.GenericSansSerif, 7.0F)
+        Dim template As String = Path.Combine(NewFolder(), "Narudzbenica.xml")
+        source.SpremiPredlozakNarudzbenica(template)
+
+        Dim loaded As New PrintOptions()
+        Dim ucitajFont As MethodInfo = GetType(PrintOptions).GetMethod("UcitajFont", BindingFlags.NonPublic Or BindingFlags.Instance)
+        ucitajFont.Invoke(loaded, {ReadOpcije(template, "NarudzbenicaFontNaslov"), 18})
+        ucitajFont.Invoke(loaded, {ReadOpcije(template, "NarudzbenicaFontF"), 21})
+
+        Assert.Equal(16.0F, loaded.NarudzbenicaFontNaslov.Size)
+        Assert.Equal(7.0F, loaded.NarudzbenicaFontF.Size)
+    End Sub
+
+    <Fact>
     Public Sub FormatXmlEscapesMarkupAndTakesNothing()
         Dim p As New PrintOptions()
         Assert.Equal("a &lt;b&gt; &amp; &quot;c&quot;", p.FormatXml("a <b> & ""c"""))
