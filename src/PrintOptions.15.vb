@@ -181,7 +181,7 @@ Partial Public Class PrintOptions
         Dim fileName As String
         ' GetProperties does not promise any fixed order, so the order of the attributes in the
         ' file can vary. Readers must look attributes up by name.
-        Dim properties As System.Reflection.PropertyInfo() = Me.[GetType]().GetProperties()
+        Dim properties As System.Reflection.PropertyInfo() = Me.GetType().GetProperties()
         Dim xml As New XmlDocument()
         xml.LoadXml("<root></root>")
         Dim root As XmlNode = xml.DocumentElement
@@ -190,33 +190,33 @@ Partial Public Class PrintOptions
         Dim child As XmlElement = xml.CreateElement("Opcije")
         root.AppendChild(child)
         Dim att_s As XmlAttribute = Nothing
-        For Each property__1 As System.Reflection.PropertyInfo In properties
+        For Each prop As System.Reflection.PropertyInfo In properties
          ' Only writable properties with no custom attributes at all are saved, so putting any
          ' attribute on a property drops it from the file. Read-only properties are never written.
-         If property__1 IsNot Nothing AndAlso property__1.CanWrite AndAlso (property__1.GetCustomAttributes(False).Length = 0) Then
+         If prop IsNot Nothing AndAlso prop.CanWrite AndAlso (prop.GetCustomAttributes(False).Length = 0) Then
 
-           att_s = xml.CreateAttribute(property__1.Name)
+           att_s = xml.CreateAttribute(prop.Name)
                ' The choice is made on the full type name as text. A property of a type not listed
                ' here falls through to ToString.
-               SELECT CASE property__1.PropertyType.ToString()
+               SELECT CASE prop.PropertyType.ToString()
                   Case "System.String"
                      ' A string still Nothing is written as an empty attribute.
-                     att_s.Value = CStr(property__1.GetValue(Me, Nothing))
+                     att_s.Value = CStr(prop.GetValue(Me, Nothing))
                   Case "System.Boolean"
-                     att_s.Value = property__1.GetValue(Me, Nothing).ToString()
+                     att_s.Value = prop.GetValue(Me, Nothing).ToString()
                   Case "System.Byte"
-                     att_s.Value = property__1.GetValue(Me, Nothing).ToString()
+                     att_s.Value = prop.GetValue(Me, Nothing).ToString()
                   Case "System.Int32"
-                     att_s.Value = property__1.GetValue(Me, Nothing).ToString()
+                     att_s.Value = prop.GetValue(Me, Nothing).ToString()
                   Case "System.Decimal"
                      ' Decimals are stored as OLE Automation currency, which is the value times
                      ' 10000 as a whole Int64. For example, 12.5 becomes "125000". The text then
                      ' has no decimal separator, so it does not depend on the current culture.
                      ' Values outside the currency range throw OverflowException, and nothing here
                      ' catches it.
-                     att_s.Value = Decimal.ToOACurrency(CDec(property__1.GetValue(Me, Nothing))).ToString()
+                     att_s.Value = Decimal.ToOACurrency(CDec(prop.GetValue(Me, Nothing))).ToString()
                   Case "System.Drawing.Color"
-                     Dim color As System.Drawing.Color = property__1.GetValue(Me, Nothing)
+                     Dim color As System.Drawing.Color = prop.GetValue(Me, Nothing)
 
                      ' Colours are stored as "A;R;G;B" in decimal. For example, opaque red is
                      ' "255;255;0;0". The alpha value is kept, so transparency survives a save.
@@ -224,13 +224,13 @@ Partial Public Class PrintOptions
                   Case "System.Drawing.Font"
                         ' Fonts are stored as Base64 binary-serialized Font objects, not as
                         ' readable names and sizes.
-                        att_s.Value = FontDajFontString(property__1.GetValue(Me, Nothing))
+                        att_s.Value = FontDajFontString(prop.GetValue(Me, Nothing))
                   Case "System.DateTime"
                      ' ToBinary keeps the DateTime Kind along with the ticks. Reading the value
                      ' back needs DateTime.FromBinary, not a date parse.
-                     att_s.Value = CDate(property__1.GetValue(Me, Nothing)).ToBinary().ToString()
+                     att_s.Value = CDate(prop.GetValue(Me, Nothing)).ToBinary().ToString()
                   Case Else
-                       att_s.Value = property__1.GetValue(Me, Nothing).ToString()
+                       att_s.Value = prop.GetValue(Me, Nothing).ToString()
                   End Select
                   child.Attributes.Append(att_s)
 
@@ -262,7 +262,7 @@ Partial Public Class PrintOptions
     ''' swallowed, and the result is then an empty string, so the attribute is written empty instead
     ''' of failing the whole save.
     ''' </summary>
-    Private Function FontDajFontString(ByVal m_font As Font) As String
+    Private Function FontDajFontString(ByVal font As Font) As String
         ' Create an instance of the '_fontString' and initialize to EmptyString.
         Dim _fontString As String = String.Empty
         Try
@@ -271,7 +271,7 @@ Partial Public Class PrintOptions
             ' Create a MemoryStream object.
             Dim xMemStream As New MemoryStream()
             ' Serrialize 'Font' object to 'MemoryStream'. 
-            formatter.Serialize(xMemStream, m_font)
+            formatter.Serialize(xMemStream, font)
             ' Assign the serrialized 'Font' object to 'FontString'.
             _fontString = FormatXml(Convert.ToBase64String(xMemStream.ToArray()))
             ' Close the memorystream object.

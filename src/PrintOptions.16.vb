@@ -33,7 +33,7 @@ Partial Public Class PrintOptions
                 Case 5
                     bf.Serialize(ms, Me._FakturaFontF)
                 Case 6
-                    bf.Serialize(ms, Me._IzvjestaFontM)
+                    bf.Serialize(ms, Me._IzvjestajFontM)
                 Case 7
                     bf.Serialize(ms, Me._IzvjestajFontV)
                 Case 8
@@ -155,7 +155,7 @@ Partial Public Class PrintOptions
                 Case 5
                     Me._FakturaFontF = bf.Deserialize(ms)
                 Case 6
-                    Me._IzvjestaFontM = bf.Deserialize(ms)
+                    Me._IzvjestajFontM = bf.Deserialize(ms)
                 Case 7
                     Me._IzvjestajFontV = bf.Deserialize(ms)
                 Case 8
@@ -188,7 +188,7 @@ Partial Public Class PrintOptions
                 Case 5
                     Me._FakturaFontF = New Font("Tahoma", 8, FontStyle.Regular)
                 Case 6
-                    Me._IzvjestaFontM = New Font("Tahoma", 9, FontStyle.Regular)
+                    Me._IzvjestajFontM = New Font("Tahoma", 9, FontStyle.Regular)
                 Case 7
                     Me._IzvjestajFontV = New Font("Tahoma", 8, FontStyle.Regular)
                 Case 8
@@ -231,7 +231,7 @@ Partial Public Class PrintOptions
                     ' Each attribute has its own Try, so a value that fails to convert, such as a
                     ' non-numeric Int32, skips only that property and loading goes on.
                     Try
-                        Dim pi As System.Reflection.PropertyInfo = Me.[GetType]().GetProperty(i.Name)
+                        Dim pi As System.Reflection.PropertyInfo = Me.GetType().GetProperty(i.Name)
                         ' Only properties with no custom attributes are read from the file; a
                         ' property with any attribute keeps its current value even if the file has
                         ' a matching attribute.
@@ -256,10 +256,10 @@ Partial Public Class PrintOptions
                                         Dim a() = i.Value.Split(";".ToCharArray())
                                         If a.Length = 4 Then
                                             Dim alpha As Integer = CInt(a(0))
-                                            Dim b As Integer = CInt(a(1))
+                                            Dim r As Integer = CInt(a(1))
                                             Dim g As Integer = CInt(a(2))
-                                            Dim r As Integer = CInt(a(3))
-                                            pi.SetValue(Me, Color.FromArgb(alpha, b, g, r), Nothing)
+                                            Dim b As Integer = CInt(a(3))
+                                            pi.SetValue(Me, Color.FromArgb(alpha, r, g, b), Nothing)
                                         End If
                                     Case "System.Drawing.Font"
                                         Dim f As Font = Me.FontUcitajFont(i.Value.ToString)

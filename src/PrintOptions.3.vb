@@ -667,13 +667,13 @@ Partial Public Class PrintOptions
             ' and any other value reads as False. The setter writes 0 for True and 1 for
             ' False. Every other flag in this class treats 0 as False, so do not copy this
             ' pattern, or its stored values, to or from the others.
-            If _ToolStripDockDdesno = 0 Then Return True Else Return False
+            If _ToolStripDockDesno = 0 Then Return True Else Return False
         End Get
         Set(ByVal Value As Boolean)
             If Value = True Then
-                _ToolStripDockDdesno = 0
+                _ToolStripDockDesno = 0
             Else
-                _ToolStripDockDdesno = 1
+                _ToolStripDockDesno = 1
             End If
         End Set
     End Property

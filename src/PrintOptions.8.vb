@@ -442,10 +442,10 @@ Partial Public Class PrintOptions
     End Property
     Public Property IzvjestajFontM() As Font
         Get
-            Return _IzvjestaFontM
+            Return _IzvjestajFontM
         End Get
         Set(ByVal value As Font)
-            _IzvjestaFontM = value
+            _IzvjestajFontM = value
 
         End Set
     End Property

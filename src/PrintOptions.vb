@@ -165,7 +165,7 @@ Partial Public Class PrintOptions
     Private _FakturaUkupnoBold As Byte
     Private _IspisRekapitulacijaPoreza As Byte
     Private _IspisRekapitulacijaPorezaPonude As Byte
-    Private _ToolStripDockDdesno As Byte
+    Private _ToolStripDockDesno As Byte
     Private _FakturaNabCijenaExcel As Byte
     Private _FakturaFooterMBS As Byte
     Private _FakturaFooterOIB As Byte
@@ -788,7 +788,7 @@ Partial Public Class PrintOptions
     Private _BazaBackFormat As Integer
     Private _PotpisDirektor As String
     Private _DodajUArtikalNazivTekst As String
-    Private _IzvjestaFontM As System.Drawing.Font
+    Private _IzvjestajFontM As System.Drawing.Font
     Private _IzvjestajFontV As System.Drawing.Font
     Private _ArtikliGridLock As Integer
     Private _PartneriGridLock As Integer
