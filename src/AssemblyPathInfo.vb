@@ -27,7 +27,7 @@ Public Class AssemblyPathInfo
     ss = Path.GetDirectoryName( _
      Assembly.GetExecutingAssembly().GetName().CodeBase)
 
-    slash = ss.IndexOf(New [String](":".ToCharArray()))
+    slash = ss.IndexOf(":")
     ' Skipping that colon and a backslash after it leaves C:\App on Windows and /usr/lib/app on
     ' Linux. With no colon, IndexOf gives -1 and only leading backslashes are dropped.
     m_PutDoDir = ss.Substring(slash + 1).TrimStart("\"c)

@@ -262,7 +262,7 @@ Partial Public Class PrintOptions
                                             pi.SetValue(Me, Color.FromArgb(alpha, r, g, b), Nothing)
                                         End If
                                     Case "System.Drawing.Font"
-                                        Dim f As Font = Me.FontUcitajFont(i.Value.ToString)
+                                        Dim f As Font = Me.FontUcitajFont(i.Value)
                                         ' FontUcitajFont returns Nothing on bad Base64 or a type
                                         ' the binder rejects, and then the current font is kept.
                                         If f IsNot Nothing Then
@@ -277,7 +277,7 @@ Partial Public Class PrintOptions
 
                                         End Try
                                     Case Else
-                                        pi.SetValue(Me, (i.Value), Nothing)
+                                        pi.SetValue(Me, i.Value, Nothing)
                                 End Select
                             End If
                         End If

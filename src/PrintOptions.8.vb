@@ -18,7 +18,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaGraniceRubovi = CByte(1) Else _NarudzbenicaGraniceRubovi = 0
+            If value Then _NarudzbenicaGraniceRubovi = 1 Else _NarudzbenicaGraniceRubovi = 0
         End Set
     End Property
     Public Property NarudzbenicaGraniceTop() As Boolean
@@ -27,7 +27,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaGraniceTop = CByte(1) Else _NarudzbenicaGraniceTop = 0
+            If value Then _NarudzbenicaGraniceTop = 1 Else _NarudzbenicaGraniceTop = 0
         End Set
     End Property
 
@@ -37,7 +37,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaGraniceGore = CByte(1) Else _NarudzbenicaGraniceGore = 0
+            If value Then _NarudzbenicaGraniceGore = 1 Else _NarudzbenicaGraniceGore = 0
         End Set
     End Property
     Public Property NarudzbenicaZaglavljeLogo() As Integer
@@ -72,9 +72,9 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As Boolean)
             If value = True Then
-                _NarudzbenicaDoleAutoLogoSize = CInt(1)
+                _NarudzbenicaDoleAutoLogoSize = 1
             Else
-                _NarudzbenicaDoleAutoLogoSize = CInt(0)
+                _NarudzbenicaDoleAutoLogoSize = 0
             End If
 
         End Set
@@ -85,7 +85,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaArtikliSlika = CByte(1) Else _NarudzbenicaArtikliSlika = 0
+            If value Then _NarudzbenicaArtikliSlika = 1 Else _NarudzbenicaArtikliSlika = 0
         End Set
     End Property
     ''' <summary>
@@ -128,7 +128,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisZiroTvrtka = CByte(1) Else _NarudzbenicaIspisZiroTvrtka = 0
+            If value Then _NarudzbenicaIspisZiroTvrtka = 1 Else _NarudzbenicaIspisZiroTvrtka = 0
         End Set
     End Property
     Public Property NarudzbenicaIspisFax() As Boolean
@@ -137,7 +137,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisFax = CByte(1) Else _NarudzbenicaIspisFax = 0
+            If value Then _NarudzbenicaIspisFax = 1 Else _NarudzbenicaIspisFax = 0
         End Set
     End Property
     Public Property NarudzbenicaIspisMobitel() As Boolean
@@ -146,7 +146,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisMobitel = CByte(1) Else _NarudzbenicaIspisMobitel = 0
+            If value Then _NarudzbenicaIspisMobitel = 1 Else _NarudzbenicaIspisMobitel = 0
         End Set
     End Property
     ''' <summary>
@@ -159,7 +159,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _SlanjeMailVertikalno = CByte(1) Else _SlanjeMailVertikalno = 0
+            If value Then _SlanjeMailVertikalno = 1 Else _SlanjeMailVertikalno = 0
             Me.NotifyPropertyChanged("SlanjeMailVertikalno")
         End Set
     End Property
@@ -174,7 +174,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisTelefon = CByte(1) Else _NarudzbenicaIspisTelefon = 0
+            If value Then _NarudzbenicaIspisTelefon = 1 Else _NarudzbenicaIspisTelefon = 0
 
         End Set
     End Property
@@ -185,7 +185,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisMail = CByte(1) Else _NarudzbenicaIspisMail = 0
+            If value Then _NarudzbenicaIspisMail = 1 Else _NarudzbenicaIspisMail = 0
 
         End Set
     End Property
@@ -199,7 +199,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisMBTvrtke = CByte(1) Else _NarudzbenicaIspisMBTvrtke = 0
+            If value Then _NarudzbenicaIspisMBTvrtke = 1 Else _NarudzbenicaIspisMBTvrtke = 0
             Me.NotifyPropertyChanged("NarudzbenicaIspisMBTvrtke")
         End Set
     End Property
@@ -210,7 +210,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisSjedisteTvrtka = CByte(1) Else _NarudzbenicaIspisSjedisteTvrtka = 0
+            If value Then _NarudzbenicaIspisSjedisteTvrtka = 1 Else _NarudzbenicaIspisSjedisteTvrtka = 0
 
         End Set
     End Property
@@ -221,7 +221,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisSjedisteDrzava = CByte(1) Else _NarudzbenicaIspisSjedisteDrzava = 0
+            If value Then _NarudzbenicaIspisSjedisteDrzava = 1 Else _NarudzbenicaIspisSjedisteDrzava = 0
 
         End Set
     End Property
@@ -232,7 +232,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisAdresaTvrtka = CByte(1) Else _NarudzbenicaIspisAdresaTvrtka = 0
+            If value Then _NarudzbenicaIspisAdresaTvrtka = 1 Else _NarudzbenicaIspisAdresaTvrtka = 0
 
         End Set
     End Property
@@ -243,7 +243,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisNazivTvrtka = CByte(1) Else _NarudzbenicaIspisNazivTvrtka = 0
+            If value Then _NarudzbenicaIspisNazivTvrtka = 1 Else _NarudzbenicaIspisNazivTvrtka = 0
 
         End Set
     End Property
@@ -255,7 +255,7 @@ Partial Public Class PrintOptions
 
         End Get
         Set(ByVal value As Boolean)
-            If value Then _NarudzbenicaIspisKontaktTvrtka = CByte(1) Else _NarudzbenicaIspisKontaktTvrtka = 0
+            If value Then _NarudzbenicaIspisKontaktTvrtka = 1 Else _NarudzbenicaIspisKontaktTvrtka = 0
 
         End Set
     End Property
@@ -275,9 +275,9 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As Boolean)
             If value = True Then
-                _NarudzbenicaAutoLogoSize = CInt(1)
+                _NarudzbenicaAutoLogoSize = 1
             Else
-                _NarudzbenicaAutoLogoSize = CInt(0)
+                _NarudzbenicaAutoLogoSize = 0
             End If
 
         End Set
@@ -305,9 +305,9 @@ Partial Public Class PrintOptions
             If value = True Then
                 ' The field is a Byte. Option Strict Off allows the implicit narrowing from
                 ' CInt.
-                _NarudzbenicaLOGO = CInt(1)
+                _NarudzbenicaLOGO = 1
             Else
-                _NarudzbenicaLOGO = CInt(0)
+                _NarudzbenicaLOGO = 0
             End If
 
         End Set
@@ -325,9 +325,9 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As Boolean)
             If value = True Then
-                _NarudzbenicaLOGO_DOLE = CInt(1)
+                _NarudzbenicaLOGO_DOLE = 1
             Else
-                _NarudzbenicaLOGO_DOLE = CInt(0)
+                _NarudzbenicaLOGO_DOLE = 0
             End If
 
         End Set
@@ -356,7 +356,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _InventuraKoloneAuto = CByte(1) Else _InventuraKoloneAuto = 0
+            If value Then _InventuraKoloneAuto = 1 Else _InventuraKoloneAuto = 0
         End Set
     End Property
     ''' <summary>
@@ -407,7 +407,7 @@ Partial Public Class PrintOptions
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value Then _UlazneFakturePrintajLogo = CByte(1) Else _UlazneFakturePrintajLogo = 0
+            If value Then _UlazneFakturePrintajLogo = 1 Else _UlazneFakturePrintajLogo = 0
         End Set
     End Property
     ''' <summary>
@@ -747,9 +747,9 @@ Partial Public Class PrintOptions
         End Get
         Set(ByVal value As Boolean)
             If value = True Then
-                _OpomenaPotpis = CInt(1)
+                _OpomenaPotpis = 1
             Else
-                _OpomenaPotpis = CInt(0)
+                _OpomenaPotpis = 0
             End If
 
         End Set

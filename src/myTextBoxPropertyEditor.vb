@@ -45,7 +45,7 @@ Public Class myTextBoxPropertyEditor
         '   focus and is in "display" mode.  Doesn't really matter.  Just
         '   return the current value of the TextBox so the PropertyGrid
         '   can take action with it.
-        Return myTextBox.Text.ToString
+        Return myTextBox.Text
     End Function
 
 End Class
